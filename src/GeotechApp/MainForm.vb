@@ -11,6 +11,8 @@ Partial Class MainForm
 
     Public _isLoaded As Boolean
 
+    Private c1ImageList As ImageList
+
     ''' <summary>
     ''' The caption set here also appears in the exit confirmation question.
     ''' </summary>
@@ -130,6 +132,9 @@ Partial Class MainForm
     Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
 
         Dim result As Integer
+
+        ' Application.Exit below raises this event again under Mono: that close was already confirmed.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
 
         ' Any answer other than Yes cancels the close and keeps the window open.
         result = MsgBox("Sei sicuro di voler uscire da " & Me.Text & "?", vbExclamation + vbYesNo)

@@ -32,6 +32,14 @@ Partial Friend Class PrintOptionsForm
         PaintPreview()
     End Sub
 
+    Private Sub PaintComponnet()
+        Me.Refresh()
+    End Sub
+
+    Private Sub PaintPreview()
+        imgLogo.Refresh()
+    End Sub
+
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Me.Close()
     End Sub

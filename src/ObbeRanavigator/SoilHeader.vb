@@ -1,0 +1,5 @@
+Namespace ObbeRanavigator
+Class SoilHeader
+    Inherits UserControl
+End Class
+End Namespace
