@@ -1,5 +1,3 @@
-Imports ObbeRa_Tests.JaldetiaTolls
-
 Public Class MainFormTests
 
     <Fact>
