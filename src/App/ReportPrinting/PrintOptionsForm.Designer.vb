@@ -1334,7 +1334,6 @@ Partial Class PrintOptionsForm
         Me.ClientSize = New System.Drawing.Size(716, 350)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.GroupBox3)
-        Me.Controls.Add(Me.fraSample4)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "PrintOptionsForm"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
