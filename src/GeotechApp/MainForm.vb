@@ -133,7 +133,7 @@ Partial Class MainForm
 
         Dim result As Integer
 
-        ' Application.Exit below raises this event again under Mono: that close was already confirmed.
+        ' Application.Exit below raises this event again on this still-open form: that close was already confirmed.
         If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
 
         ' Any answer other than Yes cancels the close and keeps the window open.
