@@ -51,14 +51,14 @@ Partial Class PrintOptionsForm
     Public WithEvents Dig_Company_Color As System.Windows.Forms.Label
     Public WithEvents Label11 As System.Windows.Forms.Label
     Public WithEvents Label12 As System.Windows.Forms.Label
-    Public WithEvents JarfFrame4 As System.Windows.Forms.GroupBox
+    Public WithEvents fraPrintColors As System.Windows.Forms.GroupBox
     Public WithEvents Grd_ReadonlyCell_ColorLBL As System.Windows.Forms.Label
     Public WithEvents Label3 As System.Windows.Forms.Label
     Public WithEvents Label24 As System.Windows.Forms.Label
     Public WithEvents Label19 As System.Windows.Forms.Label
     Public WithEvents lblF_Font As System.Windows.Forms.Label
     Public WithEvents lblE_Font As System.Windows.Forms.Label
-    Public WithEvents JarfFrame6 As System.Windows.Forms.GroupBox
+    Public WithEvents fraFontSettings As System.Windows.Forms.GroupBox
     Public WithEvents fraSample4 As System.Windows.Forms.GroupBox
     Public WithEvents _picOptions_3 As System.Windows.Forms.Panel
     Public WithEvents _picOptions_2 As System.Windows.Forms.Panel
@@ -102,14 +102,14 @@ Partial Class PrintOptionsForm
         Me.Dig_Company_Color = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
-        Me.JarfFrame4 = New System.Windows.Forms.GroupBox()
+        Me.fraPrintColors = New System.Windows.Forms.GroupBox()
         Me.Grd_ReadonlyCell_ColorLBL = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.lblF_Font = New System.Windows.Forms.Label()
         Me.lblE_Font = New System.Windows.Forms.Label()
-        Me.JarfFrame6 = New System.Windows.Forms.GroupBox()
+        Me.fraFontSettings = New System.Windows.Forms.GroupBox()
         Me.fraSample4 = New System.Windows.Forms.GroupBox()
         Me._picOptions_3 = New System.Windows.Forms.Panel()
         Me._picOptions_2 = New System.Windows.Forms.Panel()
@@ -119,7 +119,7 @@ Partial Class PrintOptionsForm
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
-        Me.JarfFrame1 = New System.Windows.Forms.GroupBox()
+        Me.fraButtons = New System.Windows.Forms.GroupBox()
         Me.btnCancel = New System.Windows.Forms.Button()
         Me.btnSave = New System.Windows.Forms.Button()
         Me.cmdDefault = New System.Windows.Forms.Button()
@@ -161,12 +161,12 @@ Partial Class PrintOptionsForm
         Me.Label5 = New System.Windows.Forms.Label()
         Me.chkCompanyName = New System.Windows.Forms.CheckBox()
         CType(Me.imgLogo, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.JarfFrame4.SuspendLayout()
-        Me.JarfFrame6.SuspendLayout()
+        Me.fraPrintColors.SuspendLayout()
+        Me.fraFontSettings.SuspendLayout()
         Me.fraSample4.SuspendLayout()
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
-        Me.JarfFrame1.SuspendLayout()
+        Me.fraButtons.SuspendLayout()
         Me.TabPage3.SuspendLayout()
         Me.GroupBox5.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
@@ -582,35 +582,35 @@ Partial Class PrintOptionsForm
         Me.Label12.Text = "رنگ نام شرکت"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'JarfFrame4
+        'fraPrintColors
         '
-        Me.JarfFrame4.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(251, Byte), Integer), CType(CType(251, Byte), Integer))
-        Me.JarfFrame4.Controls.Add(Me.Grd_ReadonlyCell_ColorLBL)
-        Me.JarfFrame4.Controls.Add(Me.Label3)
-        Me.JarfFrame4.Controls.Add(Me.Label24)
-        Me.JarfFrame4.Controls.Add(Me.Label19)
-        Me.JarfFrame4.Controls.Add(Me.lblF_Font)
-        Me.JarfFrame4.Controls.Add(Me.lblE_Font)
-        Me.JarfFrame4.Controls.Add(Me.Dig_TestName_Color)
-        Me.JarfFrame4.Controls.Add(Me.Dig_Company_Color)
-        Me.JarfFrame4.Controls.Add(Me.Label11)
-        Me.JarfFrame4.Controls.Add(Me.Label12)
-        Me.JarfFrame4.Controls.Add(Me.Dig_PrintText_Color)
-        Me.JarfFrame4.Controls.Add(Me.Label10)
-        Me.JarfFrame4.Controls.Add(Me.Dig_Header_fore_Color)
-        Me.JarfFrame4.Controls.Add(Me.Dig_Header_Back_Color)
-        Me.JarfFrame4.Controls.Add(Me.Label13)
-        Me.JarfFrame4.Controls.Add(Me.Label14)
-        Me.JarfFrame4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.JarfFrame4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.JarfFrame4.Location = New System.Drawing.Point(8, 8)
-        Me.JarfFrame4.Name = "JarfFrame4"
-        Me.JarfFrame4.Padding = New System.Windows.Forms.Padding(0)
-        Me.JarfFrame4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.JarfFrame4.Size = New System.Drawing.Size(206, 156)
-        Me.JarfFrame4.TabIndex = 21
-        Me.JarfFrame4.TabStop = False
-        Me.JarfFrame4.Text = "نمایش در چاپ"
+        Me.fraPrintColors.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(251, Byte), Integer), CType(CType(251, Byte), Integer))
+        Me.fraPrintColors.Controls.Add(Me.Grd_ReadonlyCell_ColorLBL)
+        Me.fraPrintColors.Controls.Add(Me.Label3)
+        Me.fraPrintColors.Controls.Add(Me.Label24)
+        Me.fraPrintColors.Controls.Add(Me.Label19)
+        Me.fraPrintColors.Controls.Add(Me.lblF_Font)
+        Me.fraPrintColors.Controls.Add(Me.lblE_Font)
+        Me.fraPrintColors.Controls.Add(Me.Dig_TestName_Color)
+        Me.fraPrintColors.Controls.Add(Me.Dig_Company_Color)
+        Me.fraPrintColors.Controls.Add(Me.Label11)
+        Me.fraPrintColors.Controls.Add(Me.Label12)
+        Me.fraPrintColors.Controls.Add(Me.Dig_PrintText_Color)
+        Me.fraPrintColors.Controls.Add(Me.Label10)
+        Me.fraPrintColors.Controls.Add(Me.Dig_Header_fore_Color)
+        Me.fraPrintColors.Controls.Add(Me.Dig_Header_Back_Color)
+        Me.fraPrintColors.Controls.Add(Me.Label13)
+        Me.fraPrintColors.Controls.Add(Me.Label14)
+        Me.fraPrintColors.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.fraPrintColors.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.fraPrintColors.Location = New System.Drawing.Point(8, 8)
+        Me.fraPrintColors.Name = "fraPrintColors"
+        Me.fraPrintColors.Padding = New System.Windows.Forms.Padding(0)
+        Me.fraPrintColors.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.fraPrintColors.Size = New System.Drawing.Size(206, 156)
+        Me.fraPrintColors.TabIndex = 21
+        Me.fraPrintColors.TabStop = False
+        Me.fraPrintColors.Text = "نمایش در چاپ"
         '
         'Grd_ReadonlyCell_ColorLBL
         '
@@ -679,23 +679,23 @@ Partial Class PrintOptionsForm
         Me.lblE_Font.Size = New System.Drawing.Size(79, 12)
         Me.lblE_Font.TabIndex = 18
         '
-        'JarfFrame6
+        'fraFontSettings
         '
-        Me.JarfFrame6.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(251, Byte), Integer), CType(CType(251, Byte), Integer))
-        Me.JarfFrame6.Controls.Add(Me.fraSample4)
-        Me.JarfFrame6.Controls.Add(Me.Label19)
-        Me.JarfFrame6.Controls.Add(Me.lblF_Font)
-        Me.JarfFrame6.Controls.Add(Me.lblE_Font)
-        Me.JarfFrame6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.JarfFrame6.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.JarfFrame6.Location = New System.Drawing.Point(221, 10)
-        Me.JarfFrame6.Name = "JarfFrame6"
-        Me.JarfFrame6.Padding = New System.Windows.Forms.Padding(0)
-        Me.JarfFrame6.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.JarfFrame6.Size = New System.Drawing.Size(176, 160)
-        Me.JarfFrame6.TabIndex = 0
-        Me.JarfFrame6.TabStop = False
-        Me.JarfFrame6.Text = " تنظیمات فونت"
+        Me.fraFontSettings.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(251, Byte), Integer), CType(CType(251, Byte), Integer))
+        Me.fraFontSettings.Controls.Add(Me.fraSample4)
+        Me.fraFontSettings.Controls.Add(Me.Label19)
+        Me.fraFontSettings.Controls.Add(Me.lblF_Font)
+        Me.fraFontSettings.Controls.Add(Me.lblE_Font)
+        Me.fraFontSettings.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.fraFontSettings.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.fraFontSettings.Location = New System.Drawing.Point(221, 10)
+        Me.fraFontSettings.Name = "fraFontSettings"
+        Me.fraFontSettings.Padding = New System.Windows.Forms.Padding(0)
+        Me.fraFontSettings.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.fraFontSettings.Size = New System.Drawing.Size(176, 160)
+        Me.fraFontSettings.TabIndex = 0
+        Me.fraFontSettings.TabStop = False
+        Me.fraFontSettings.Text = " تنظیمات فونت"
         '
         'fraSample4
         '
@@ -762,9 +762,9 @@ Partial Class PrintOptionsForm
         Me.TabPage1.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(251, Byte), Integer), CType(CType(251, Byte), Integer))
         Me.TabPage1.Controls.Add(Me.GroupBox2)
         Me.TabPage1.Controls.Add(Me.GroupBox1)
-        Me.TabPage1.Controls.Add(Me.JarfFrame6)
-        Me.TabPage1.Controls.Add(Me.JarfFrame4)
-        Me.TabPage1.Controls.Add(Me.JarfFrame1)
+        Me.TabPage1.Controls.Add(Me.fraFontSettings)
+        Me.TabPage1.Controls.Add(Me.fraPrintColors)
+        Me.TabPage1.Controls.Add(Me.fraButtons)
         Me.TabPage1.Location = New System.Drawing.Point(4, 25)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Size = New System.Drawing.Size(708, 283)
@@ -798,19 +798,19 @@ Partial Class PrintOptionsForm
         Me.GroupBox3.TabIndex = 0
         Me.GroupBox3.TabStop = False
         '
-        'JarfFrame1
+        'fraButtons
         '
-        Me.JarfFrame1.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(251, Byte), Integer), CType(CType(251, Byte), Integer))
-        Me.JarfFrame1.Controls.Add(Me.btnCancel)
-        Me.JarfFrame1.Controls.Add(Me.btnSave)
-        Me.JarfFrame1.Controls.Add(Me.cmdDefault)
-        Me.JarfFrame1.Location = New System.Drawing.Point(8, 176)
-        Me.JarfFrame1.Name = "JarfFrame1"
-        Me.JarfFrame1.Padding = New System.Windows.Forms.Padding(0)
-        Me.JarfFrame1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.JarfFrame1.Size = New System.Drawing.Size(220, 79)
-        Me.JarfFrame1.TabIndex = 5
-        Me.JarfFrame1.TabStop = False
+        Me.fraButtons.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(251, Byte), Integer), CType(CType(251, Byte), Integer))
+        Me.fraButtons.Controls.Add(Me.btnCancel)
+        Me.fraButtons.Controls.Add(Me.btnSave)
+        Me.fraButtons.Controls.Add(Me.cmdDefault)
+        Me.fraButtons.Location = New System.Drawing.Point(8, 176)
+        Me.fraButtons.Name = "fraButtons"
+        Me.fraButtons.Padding = New System.Windows.Forms.Padding(0)
+        Me.fraButtons.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.fraButtons.Size = New System.Drawing.Size(220, 79)
+        Me.fraButtons.TabIndex = 5
+        Me.fraButtons.TabStop = False
         '
         'btnCancel
         '
@@ -1340,12 +1340,12 @@ Partial Class PrintOptionsForm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "تنظیمات"
         CType(Me.imgLogo, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.JarfFrame4.ResumeLayout(False)
-        Me.JarfFrame6.ResumeLayout(False)
+        Me.fraPrintColors.ResumeLayout(False)
+        Me.fraFontSettings.ResumeLayout(False)
         Me.fraSample4.ResumeLayout(False)
         Me.TabControl1.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)
-        Me.JarfFrame1.ResumeLayout(False)
+        Me.fraButtons.ResumeLayout(False)
         Me.TabPage3.ResumeLayout(False)
         Me.GroupBox5.ResumeLayout(False)
         Me.GroupBox5.PerformLayout()
@@ -1362,7 +1362,7 @@ Partial Class PrintOptionsForm
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents JarfFrame1 As System.Windows.Forms.GroupBox
+    Friend WithEvents fraButtons As System.Windows.Forms.GroupBox
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnSave As System.Windows.Forms.Button
     Friend WithEvents cmdDefault As System.Windows.Forms.Button
