@@ -21,18 +21,18 @@ Partial Friend Class PrintOptionsForm
     End Sub
 
     ''' <summary>
-    ''' Makes the logo buttons and image visible before calling PaintComponnet and PaintPreview, so
+    ''' Makes the logo buttons and image visible before calling PaintComponent and PaintPreview, so
     ''' both repaints run with those controls already shown.
     ''' </summary>
     Private Sub ShowLogoOptions()
         btnLogo.Visible = True
         btnDelLogo.Visible = True
         imgLogo.Visible = True
-        PaintComponnet()
+        PaintComponent()
         PaintPreview()
     End Sub
 
-    Private Sub PaintComponnet()
+    Private Sub PaintComponent()
         Me.Refresh()
     End Sub
 
